@@ -26,7 +26,9 @@ Public Class frmMainTests
 
     <Fact>
     Public Sub EachButtonShowsItsHoverTextAndImageAndRestoresThemOnLeave()
-        Dim form As New IxvaVio.frmMain
+        Dim form As New IxvaVio.frmMain, startedIn = Environment.CurrentDirectory
+        ' The program may be started from any folder: the art must still come from its own.
+        Environment.CurrentDirectory = IO.Path.GetTempPath()
         Dim raise = Sub(button As Control, name As String) GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(button, {EventArgs.Empty})
         For Each expected In {({"btnSongs", "- Songs -", "Songs"}), ({"btnRoboGo", "- RoboGo Files -", "RoboGo Files"}),
                               ({"btnPics", "- Pictures -", "Pictures"}), ({"btnVideo", "- Video -", "Video"}),
@@ -45,6 +47,7 @@ Public Class frmMainTests
             Assert.NotSame(hovered, button.BackgroundImage)
             Assert.Equal(Color.White, button.ForeColor)
         Next
+        Environment.CurrentDirectory = startedIn
     End Sub
 
 End Class
