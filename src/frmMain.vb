@@ -82,10 +82,7 @@ Partial Public Class frmMain
             .Text = "Video"
         End With
     End Sub
-    ''' <summary>
-    ''' The Handles clause wires this to btnExe, whatever the method name says.
-    ''' </summary>
-    Private Sub btnExes_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnExe.MouseEnter
+    Private Sub btnExe_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnExe.MouseEnter
         With btnExe
             .BackgroundImage = Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ref/bdonback3bb.jpg"))
             .Text = "- Executables -"
